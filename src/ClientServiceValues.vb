@@ -1,0 +1,50 @@
+''' <summary>
+''' All setters ignore their value, so these settings cannot be overridden at runtime.
+''' </summary>
+Friend Class ClientServiceValues
+    Implements Global.Utilities.Contracts.IServiceValues
+
+
+    ''' <summary>
+    ''' Get/Set DefaultPort
+    ''' </summary>
+    ''' <returns>DefaultPort</returns>
+    Public Property DefaultPort() As String Implements Global.Utilities.Contracts.IServiceValues.DefaultPort
+        Get
+            Return "8750"
+        End Get
+        Set(value As String)
+
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Get/Set ServiceAddressValue
+    ''' </summary>
+    ''' <returns>ServiceAddressValue</returns>
+    Public Property ServiceAddressValue() As String Implements Global.Utilities.Contracts.IServiceValues.ServiceAddressValue
+        Get
+            ' Resolved from this machine's own name on every read, so the client always targets a
+            ' service on the local host; assigned values are discarded.
+            Return Global.Utilities.Networking.IPNetworking.GetIPV4Address(System.Environment.MachineName)
+        End Get
+        Set(value As String)
+
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Get/Set ServicePortValue
+    ''' </summary>
+    ''' <returns>ServicePortValue</returns>
+    Public Property ServicePortValue() As String Implements Global.Utilities.Contracts.IServiceValues.ServicePortValue
+        Get
+            ' Same literal as DefaultPort; change both together or they disagree.
+            Return "8750"
+        End Get
+        Set(value As String)
+
+        End Set
+    End Property
+
+End Class
