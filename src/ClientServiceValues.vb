@@ -7,6 +7,8 @@ Friend Class ClientServiceValues
 
     ''' <summary>
     ''' Get/Set DefaultPort
+    ''' The setter ignores its value, so reads always return 8750, the same port as
+    ''' ServicePortValue.
     ''' </summary>
     ''' <returns>DefaultPort</returns>
     Public Property DefaultPort() As String Implements Global.Utilities.Contracts.IServiceValues.DefaultPort
@@ -26,6 +28,7 @@ Friend Class ClientServiceValues
         Get
             ' Resolved from this machine's own name on every read, so the client always targets a
             ' service on the local host; assigned values are discarded.
+            ' This is looked up from the machine name on every read and is not cached.
             Return Global.Utilities.Networking.IPNetworking.GetIPV4Address(System.Environment.MachineName)
         End Get
         Set(value As String)
