@@ -1,8 +1,11 @@
+Imports Utilities.Contracts
+Imports Utilities.Networking
+
 ''' <summary>
 ''' All setters ignore their value, so these settings cannot be overridden at runtime.
 ''' </summary>
 Friend Class ClientServiceValues
-    Implements Global.Utilities.Contracts.IServiceValues
+    Implements IServiceValues
 
 
     ''' <summary>
@@ -11,7 +14,7 @@ Friend Class ClientServiceValues
     ''' ServicePortValue.
     ''' </summary>
     ''' <returns>DefaultPort</returns>
-    Public Property DefaultPort() As String Implements Global.Utilities.Contracts.IServiceValues.DefaultPort
+    Public Property DefaultPort As String Implements IServiceValues.DefaultPort
         Get
             Return "8750"
         End Get
@@ -24,12 +27,12 @@ Friend Class ClientServiceValues
     ''' Get/Set ServiceAddressValue
     ''' </summary>
     ''' <returns>ServiceAddressValue</returns>
-    Public Property ServiceAddressValue() As String Implements Global.Utilities.Contracts.IServiceValues.ServiceAddressValue
+    Public Property ServiceAddressValue As String Implements IServiceValues.ServiceAddressValue
         Get
             ' Resolved from this machine's own name on every read, so the client always targets a
             ' service on the local host; assigned values are discarded.
             ' This is looked up from the machine name on every read and is not cached.
-            Return Global.Utilities.Networking.IPNetworking.GetIPV4Address(System.Environment.MachineName)
+            Return IPNetworking.GetIPV4Address(Environment.MachineName)
         End Get
         Set(value As String)
 
@@ -40,7 +43,7 @@ Friend Class ClientServiceValues
     ''' Get/Set ServicePortValue
     ''' </summary>
     ''' <returns>ServicePortValue</returns>
-    Public Property ServicePortValue() As String Implements Global.Utilities.Contracts.IServiceValues.ServicePortValue
+    Public Property ServicePortValue As String Implements IServiceValues.ServicePortValue
         Get
             ' Same literal as DefaultPort; change both together or they disagree.
             Return "8750"
