@@ -45,8 +45,7 @@ Friend Class ClientServiceValues
     ''' <returns>ServicePortValue</returns>
     Public Property ServicePortValue As String Implements IServiceValues.ServicePortValue
         Get
-            ' Same literal as DefaultPort; change both together or they disagree.
-            Return "8750"
+            Return DefaultPort
         End Get
         Set(value As String)
 
